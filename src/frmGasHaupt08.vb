@@ -690,6 +690,24 @@ Imports System.Windows.Forms
 
     End Sub
 
+    Private Sub SeitenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeitenToolStripMenuItem.Click
+        Try
+            PrintDocument1.DefaultPageSettings = PrintPageSettings
+            StringToPrint = txtSehen.Text
+            Seitenansicht.Document = PrintDocument1
+            ' The preview's own print button follows Datei → Drucken, so DemoGrenze holds here too.
+            For Each Leiste In Seitenansicht.Controls.OfType(Of ToolBar)()
+                Leiste.Buttons(0).Enabled = mnuDrucken.Enabled
+            Next
+            For Each Leiste In Seitenansicht.Controls.OfType(Of ToolStrip)()
+                Leiste.Items(0).Enabled = mnuDrucken.Enabled
+            Next
+            Seitenansicht.ShowDialog()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
     Sub Speichern()
     End Sub
 

@@ -44,9 +44,9 @@ Public MustInherit Class Basis
             AddHandler Uhr.Tick, Sub()
                                      For Each Fenster In Application.OpenForms.Cast(Of Form)().Where(Function(F) F.Modal AndAlso F.Visible).ToList()
                                          Dim Text = Fenster.GetType().GetField("msgbox_text", Alle)
-                                         Meldungen.Add(If(Text Is Nothing, Fenster.Name, Text.GetValue(Fenster)))
+                                         Meldungen.Add(If(Text?.GetValue(Fenster), If(Fenster.Name = "", Fenster.Text, Fenster.Name)))
                                          Antwort?.Invoke(Fenster)
-                                         Fenster.Close()
+                                         If Fenster.DialogResult = DialogResult.None Then Fenster.Close()
                                      Next
                                  End Sub
             Uhr.Start()
