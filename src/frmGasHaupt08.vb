@@ -223,6 +223,8 @@ Imports System.Windows.Forms
 
         Löschen()
         I += 1
+        ' The material stays checked, so the next section takes it unless another is chosen.
+        Rohrmat(S1, I) = Rohrmat(S1, I - 1)
         m += 1
         n += 1
         If rbtnGaszähler.Checked Then

@@ -8,7 +8,7 @@
 Public MustInherit Class Basis
     Implements IDisposable
     Protected Const Alle As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Static Or BindingFlags.Instance
-    Protected ReadOnly Ordner As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    Protected ReadOnly Ordner As String = Path.Combine(Path.GetTempPath(), "Gasinstallation08.Tests", Path.GetRandomFileName())
     Protected ReadOnly Meldungen As New List(Of String)
 
     Protected Sub New()
@@ -54,6 +54,12 @@ Public MustInherit Class Basis
         End Using
     End Sub
 
+    ''' <summary>Antwortet einem Dialog wie ein Nutzer: Eingabe ins aktive Feld, dann die Standardschaltfläche.</summary>
+    Protected Shared Sub Bestätigen(Fenster As Form, Optional Eingabe As String = Nothing)
+        If Eingabe IsNot Nothing Then Fenster.ActiveControl.Text = Eingabe
+        CType(Fenster.AcceptButton, Button).PerformClick()
+    End Sub
+
     ''' <summary>Lässt die Nachrichtenschleife laufen, bis Bedingung gilt (höchstens 10 s).</summary>
     Protected Sub Warten(Bedingung As Func(Of Boolean))
         Dim Ende = Now.AddSeconds(10)
@@ -67,7 +73,7 @@ Public MustInherit Class Basis
         For Each Eigenschaft In Formulare.GetType().GetProperties()
             Eigenschaft.SetValue(Formulare, Nothing)
         Next
-        Directory.SetCurrentDirectory(Path.GetTempPath())
-        Directory.Delete(Ordner, True)
+        ' Der Ordner selbst bleibt: Monos Dateidialog merkt sich den zuletzt benutzten.
+        Array.ForEach(Directory.GetFiles(Ordner), AddressOf File.Delete)
     End Sub
 End Class

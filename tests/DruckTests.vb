@@ -2,14 +2,22 @@ Public Class DruckTests
     Inherits Basis
 
     <Fact>
-    Public Sub Drucken_teilt_einen_langen_Bericht_auf_Seiten_und_stellt_StringToPrint_wieder_her()
+    Public Sub Seite_einrichten_und_Drucken_teilen_einen_langen_Bericht_auf_Seiten_im_Querformat()
         Dim Haupt = Formular(Of frmGasHaupt08)()
         Haupt.txtSehen.Text = String.Join(vbCrLf, Enumerable.Range(1, 150).Select(Function(Z) "Zeile " & Z))
         Dim Vorschau As New Drawing.Printing.PreviewPrintController
         Haupt.PrintDocument1.PrintController = Vorschau
-        Bei(Sub() Haupt.mnuDrucken.PerformClick(), Sub(Fenster) Fenster.DialogResult = DialogResult.OK)
-        Assert.Equal({"Print"}, Meldungen)
+        Dim Querformat As New List(Of Boolean)
+        AddHandler Haupt.PrintDocument1.PrintPage, Sub(Sender, Seite) Querformat.Add(Seite.PageSettings.Landscape)
+        Bei(Sub() Haupt.SeiteEinrichten.PerformClick(),
+            Sub(Fenster)
+                CType(Fenster.Controls.Find("radio_landscape", True).Single(), RadioButton).Checked = True
+                Bestätigen(Fenster)
+            End Sub)
+        Bei(Sub() Haupt.mnuDrucken.PerformClick(), Sub(Fenster) Bestätigen(Fenster))
+        Assert.Equal(2, Meldungen.Count)
         Assert.True(Vorschau.GetPreviewPageInfo().Length > 1)
+        Assert.All(Querformat, Sub(Quer) Assert.True(Quer))
         Assert.Equal(Haupt.txtSehen.Text, StringToPrint)
     End Sub
 
@@ -21,5 +29,14 @@ Public Class DruckTests
         Assert.Equal({"Seitenansicht"}, Meldungen)
         Assert.Same(Haupt.PrintDocument1, Haupt.Seitenansicht.Document)
         Assert.Equal("Bericht", StringToPrint)
+    End Sub
+
+    <Fact>
+    Public Sub Speichern_unter_schreibt_den_Bericht_in_die_gewählte_Datei()
+        Dim Haupt = Formular(Of frmGasHaupt08)()
+        Haupt.txtSehen.Text = "Bericht" & vbCrLf & "Zeile 2"
+        Dim Ziel = Path.Combine(Ordner, "bericht.txt")
+        Bei(Sub() Haupt.SpeichernUnterToolStripMenuItem.PerformClick(), Sub(Fenster) Bestätigen(Fenster, Ziel))
+        Assert.Equal(Haupt.txtSehen.Text & vbCrLf, File.ReadAllText(Ziel))
     End Sub
 End Class

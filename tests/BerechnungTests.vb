@@ -1,0 +1,191 @@
+Public Class BerechnungTests
+    Inherits Basis
+
+    ''' <summary>Wie nach den Projektdaten: Anpasswert gelesen, das Hauptfenster offen.</summary>
+    Private Function Hauptfenster() As frmGasHaupt08
+        Formular(Of frmVerwaltung)().Show()
+        Dim Haupt = Formular(Of frmGasHaupt08)()
+        Haupt.Show()
+        Haupt.btnWobbez.PerformClick()
+        Return Haupt
+    End Function
+
+    ''' <summary>Gibt eine Teilstrecke ein: Verbraucher, Belastung "+", Leitungsart, Maße und Einzelwiderstände "+".</summary>
+    Private Sub Teilstrecke(Haupt As frmGasHaupt08, Verbraucher As Integer, kW As String, Nr As String, Länge As String)
+        With Haupt
+            .cbVerbraucher.SelectedIndex = Verbraucher
+            .txtBelastungkW.Text = kW
+            .btnAdd1.PerformClick()
+            .cbLtgArt.SelectedIndex = 1
+            For Each Eingabe In {Tuple.Create(.txtTeilstreckeNr, Nr), Tuple.Create(.txtTeilstreckeLänge, Länge), Tuple.Create(.txtHöhe, "2"),
+                                 Tuple.Create(.txtAbsperrh, "1"), Tuple.Create(.txtEckv, "0"), Tuple.Create(.txtBog, "2"),
+                                 Tuple.Create(.txtTStck, "1"), Tuple.Create(.txtWinkel, "0"), Tuple.Create(.txtRedu, "0")}
+                Eingabe.Item1.Text = Eingabe.Item2
+            Next
+            Bei(Sub() .btnAdd2.PerformClick())
+        End With
+    End Sub
+
+    Private Shared Function Strömungswächter(Haupt As frmGasHaupt08) As RadioButton
+        Return Haupt.Controls.Find("rbnStrömungswächter", True).Single()
+    End Function
+
+    <Fact>
+    Public Sub Wobbezahl_für_Erdgas_L_und_Erdgas_H()
+        Dim Haupt = Hauptfenster()
+        HUB(0) = 9.5
+        Haupt.btnWobbez.PerformClick()
+        Dim Werte = Function() {Haupt.txtHub.Text, Haupt.txtHeizwert.Text, Haupt.txtBrennwert.Text, Haupt.txtWobbezahl.Text}
+        Assert.Equal({CStr(9.5), CStr(9.7), CStr(10.75), CStr(13.43)}, Werte())
+        Haupt.optErdgasH.Checked = True
+        Haupt.btnWobbez.PerformClick()
+        Assert.Equal({CStr(8.6), CStr(8.78), CStr(9.73), CStr(12.16)}, Werte())
+    End Sub
+
+    <Fact>
+    Public Sub Strang_eingeben_summiert_Belastungen_und_Teilstrecken_mit_Verbraucher_und_Leitungsart()
+        Dim Haupt = Hauptfenster()
+        Haupt.optStahlrohr.Checked = True
+        Haupt.txtStrangNr.Text = "1"
+        Haupt.cbVerbraucher.SelectedIndex = 0
+        Haupt.txtBelastungkW.Text = "10"
+        Haupt.btnAdd1.PerformClick()
+        Teilstrecke(Haupt, 4, "24", "1", "10")
+        Assert.Empty(Meldungen)
+        Assert.Equal({"34", "10"}, {Haupt.txtSumBelast.Text, Haupt.txtSumTeilstr.Text})
+        Assert.Equal({"St", "HK", "VT"}, {Rohrmat(0, 0), BeZ1(0, 0), BeZ2(0, 0)})
+        Assert.Equal(5.1, SumZetha(0, 0), 6)
+        Assert.Equal(34 / 8.6, Volumen(0, 0), 5)
+        Assert.True(Haupt.rbtnGaszähler.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub Eingaben_außerhalb_der_Grenzen_und_fehlendes_Rohrmaterial_werden_abgewiesen()
+        Dim Haupt = Hauptfenster()
+        With Haupt
+            .txtBelastungkW.Text = "5"
+            Bei(Sub() .btnAdd1.PerformClick())
+            .txtStrangNr.Text = "1"
+            .txtBelastungkW.Text = "1001"
+            Bei(Sub() .btnAdd1.PerformClick())
+            Bei(Sub() .btnAdd2.PerformClick())
+            .optCuRohr.Checked = True
+            Dim Felder = {.txtTeilstreckeNr, .txtTeilstreckeLänge, .txtHöhe, .txtAbsperrh, .txtEckv, .txtBog, .txtTStck, .txtWinkel, .txtRedu}
+            For Each Feld In Felder
+                Feld.Text = "1"
+            Next
+            Dim Falsch = {"0", "101", "-11", "10", "10", "51", "21", "21", "21"}
+            For Nr = 0 To 8
+                Felder(Nr).Text = Falsch(Nr)
+                Bei(Sub() .btnAdd2.PerformClick())
+                Felder(Nr).Text = "1"
+            Next
+        End With
+        Assert.Equal({"Buchstaben und Zahlen zwischen 1 und 20 eingeben", "Nur Zahlen zwischen 0,2 und 1000 eingeben",
+                      "Bitte Rohrmaterial eigeben zB Stahlrohr, CuRohr oder VPERohr",
+                      "Nur Zahlen zwischen 1 und 1000 eingeben", "Nur Zahlen zwischen 0,2 und 100 eingeben", "Nur Zahlen zwischen -10 und 50 eingeben",
+                      "Nur Zahlen zwischen 1 und 9 eingeben", "Nur Zahlen zwischen 1 und 9 eingeben", "Nur Zahlen zwischen 1 und 50 eingeben",
+                      "Nur Zahlen zwischen 1 und 20 eingeben", "Nur Zahlen zwischen 1und 20 eingeben", "Nur Zahlen zwischen 1 und 20 eingeben"}, Meldungen)
+        Assert.Equal(0, SumWBelast)
+        Assert.Equal(0, SumLängeTeilstrk)
+    End Sub
+
+    <Fact>
+    Public Sub Gaszähler_und_Strömungswächter_nach_dem_Volumenstrom()
+        Dim Haupt = Hauptfenster()
+        Haupt.optStahlrohr.Checked = True
+        Haupt.txtStrangNr.Text = "1"
+        Teilstrecke(Haupt, 4, "34", "1", "10")
+        Haupt.rbtnGaszähler.Checked = True
+        Strömungswächter(Haupt).Checked = True
+        Assert.Equal({"G 4  ", "GS 4  "}, {GZ, GS})
+        Assert.Equal(30 + 100 * (34 / 8.6) / 36, dPgz(0), 4)
+        Assert.Equal(50 * (34 / 8.6 / 4) ^ 2, dpgs(0), 4)
+    End Sub
+
+    <Fact>
+    Public Sub Grössenstufen_von_Gaszähler_und_Strömungswächter_und_ihre_Druckverluste()
+        Dim Stufen As New List(Of Tuple(Of String, Double, String, Double))
+        For Each Strom In {4.0, 8.0, 22.0, 30.0}
+            Volum = Strom
+            z0 = 1
+            z1 = 1
+            Gaszählergrösse()
+            Strömungssicherung(Volum)
+            Stufen.Add(Tuple.Create(GZ, Math.Round(dPgz(0), 2), GS, Math.Round(dpgs(0), 2)))
+        Next
+        Assert.Equal({Tuple.Create("G 4  ", 41.11, "GS 4  ", 50.0), Tuple.Create("G 10 ", 35.69, "GS 10 ", 32.0),
+                      Tuple.Create("G 25 ", 32.11, "GS 25 ", 38.72), Tuple.Create("G 25 ", 32.11, "GS 25 ", 38.72)}, Stufen)
+        Assert.Equal(0, z0)
+        Volum = 1.6
+        z0 = 0
+        Gaszählergrösse()
+        Strömungssicherung(Volum)
+        Assert.Equal({"G 25 ", "GS 2,5"}, {GZ, GS})
+    End Sub
+
+    <Fact>
+    Public Sub Nächster_Strang_zeigt_den_Bericht_und_hängt_den_zweiten_Strang_an()
+        Dim Haupt = Hauptfenster()
+        Haupt.optStahlrohr.Checked = True
+        Haupt.txtStrangNr.Text = "1"
+        Teilstrecke(Haupt, 4, "20", "1", "10")
+        Haupt.rbtnGaszähler.Checked = True
+        Strömungswächter(Haupt).Checked = True
+        Haupt.btnNächteTeilstrk.PerformClick()
+        Teilstrecke(Haupt, 5, "11", "2", "6")
+        Bei(Sub() Haupt.btnNächsterStrang.PerformClick())
+        Dim Erster = Haupt.txtSehen.Text
+        Assert.StartsWith("zenmerix-p die kleinen Hilfen", Erster)
+        Assert.True(DN(0, 0) > 0 AndAlso DN(0, 1) > 0)
+        Dim Zeilen = Erster.Split({vbCrLf}, StringSplitOptions.None)
+        Dim Zähler = Array.FindIndex(Zeilen, Function(Z) Z.Contains("Gaszähler G 2,5"))
+        Dim Letzte = Function(Z As String) CDbl(Z.Split({" "c}, StringSplitOptions.RemoveEmptyEntries).Last())
+        Assert.Equal(Letzte(Zeilen(Zähler - 1)) + Letzte(Zeilen(Zähler)) + Letzte(Zeilen(Zähler + 1)), Letzte(Zeilen(Zähler + 3)), 1)
+
+        Haupt.optCuRohr.Checked = True
+        Haupt.txtStrangNr.Text = "2"
+        Teilstrecke(Haupt, 4, "30", "1", "12")
+        Haupt.rbtnGaszähler.Checked = True
+        Strömungswächter(Haupt).Checked = True
+        Bei(Sub() Haupt.btnNächsterStrang.PerformClick())
+        Assert.Empty(Meldungen)
+        Assert.StartsWith(Erster, Haupt.txtSehen.Text)
+        Dim Zweiter = Haupt.txtSehen.Text.Substring(Erster.Length)
+        Assert.Contains("Druckverlustberechnung der Gasleitung Strang Nr: 2", Zweiter)
+        Assert.DoesNotContain("Projekt Nr.:", Zweiter)
+        Assert.Contains("Cu", Zweiter)
+    End Sub
+
+    <Fact>
+    Public Sub RohrWahl_wählt_die_Nennweite_nach_Rohrmaterial()
+        D0 = 21.25
+        Dim Weiten As New List(Of Integer)
+        For Each Material In {"St", "Cu", "ESt", "VPE", "PEv"}
+            Rohrmat(0, 0) = Material
+            RohrWahl()
+            Weiten.Add(DN(0, 0))
+        Next
+        Assert.Equal({20, 28, 25, 25, 25}, Weiten)
+    End Sub
+
+    <Fact>
+    Public Sub KorrekturI_nimmt_grössere_Rohre_bis_der_Druckverlust_passt()
+        Werte()
+        RO(0) = 0.8
+        Wicht = 0.8
+        Volum = 5
+        teilstrläng(0, 0) = 10
+        SumZetha(0, 0) = 1
+        Rohrmat(0, 0) = "St"
+        D0 = 15
+        RohrWahl()
+        PTeilstrck = 50
+        Widerstandswert()
+        ZetaLge()
+        RohrWiderstand()
+        Assert.True(DN(0, 0) > 15)
+        Assert.True(Pverbraucht(0, 0) <= 50)
+        Assert.Equal(Di(E), Dm(0, 0))
+    End Sub
+End Class
