@@ -26,9 +26,14 @@ Public Class BerechnungTests
         End With
     End Sub
 
-    Private Shared Function Strömungswächter(Haupt As frmGasHaupt08) As RadioButton
-        Return Haupt.Controls.Find("rbnStrömungswächter", True).Single()
-    End Function
+    ''' <summary>Beginnt einen Strang: Rohrmaterial, Strang Nr, erste Teilstrecke, Gaszähler und Gasströmungswächter.</summary>
+    Private Sub Strang(Haupt As frmGasHaupt08, Material As RadioButton, Nr As String, kW As String, Länge As String)
+        Material.Checked = True
+        Haupt.txtStrangNr.Text = Nr
+        Teilstrecke(Haupt, 4, kW, "1", Länge)
+        Haupt.rbtnGaszähler.Checked = True
+        CType(Haupt.Controls.Find("rbnStrömungswächter", True).Single(), RadioButton).Checked = True
+    End Sub
 
     <Fact>
     Public Sub Wobbezahl_für_Erdgas_L_und_Erdgas_H()
@@ -93,11 +98,7 @@ Public Class BerechnungTests
     <Fact>
     Public Sub Gaszähler_und_Strömungswächter_nach_dem_Volumenstrom()
         Dim Haupt = Hauptfenster()
-        Haupt.optStahlrohr.Checked = True
-        Haupt.txtStrangNr.Text = "1"
-        Teilstrecke(Haupt, 4, "34", "1", "10")
-        Haupt.rbtnGaszähler.Checked = True
-        Strömungswächter(Haupt).Checked = True
+        Strang(Haupt, Haupt.optStahlrohr, "1", "34", "10")
         Assert.Equal({"G 4  ", "GS 4  "}, {GZ, GS})
         Assert.Equal(30 + 100 * (34 / 8.6) / 36, dPgz(0), 4)
         Assert.Equal(50 * (34 / 8.6 / 4) ^ 2, dpgs(0), 4)
@@ -127,11 +128,7 @@ Public Class BerechnungTests
     <Fact>
     Public Sub Nächster_Strang_zeigt_den_Bericht_und_hängt_den_zweiten_Strang_an()
         Dim Haupt = Hauptfenster()
-        Haupt.optStahlrohr.Checked = True
-        Haupt.txtStrangNr.Text = "1"
-        Teilstrecke(Haupt, 4, "20", "1", "10")
-        Haupt.rbtnGaszähler.Checked = True
-        Strömungswächter(Haupt).Checked = True
+        Strang(Haupt, Haupt.optStahlrohr, "1", "20", "10")
         Haupt.btnNächteTeilstrk.PerformClick()
         Teilstrecke(Haupt, 5, "11", "2", "6")
         Bei(Sub() Haupt.btnNächsterStrang.PerformClick())
@@ -143,11 +140,7 @@ Public Class BerechnungTests
         Dim Letzte = Function(Z As String) CDbl(Z.Split({" "c}, StringSplitOptions.RemoveEmptyEntries).Last())
         Assert.Equal(Letzte(Zeilen(Zähler - 1)) + Letzte(Zeilen(Zähler)) + Letzte(Zeilen(Zähler + 1)), Letzte(Zeilen(Zähler + 3)), 1)
 
-        Haupt.optCuRohr.Checked = True
-        Haupt.txtStrangNr.Text = "2"
-        Teilstrecke(Haupt, 4, "30", "1", "12")
-        Haupt.rbtnGaszähler.Checked = True
-        Strömungswächter(Haupt).Checked = True
+        Strang(Haupt, Haupt.optCuRohr, "2", "30", "12")
         Bei(Sub() Haupt.btnNächsterStrang.PerformClick())
         Assert.Empty(Meldungen)
         Assert.StartsWith(Erster, Haupt.txtSehen.Text)
