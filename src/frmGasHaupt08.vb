@@ -316,11 +316,15 @@ Imports System.Windows.Forms
 
     End Sub
     Sub GSSteuerung()
+        ' Steuerung's loop leaves I one past the last section. GSSumVerbr reads the flow monitor and
+        ' meter losses at the last section, so they are stored there.
+        I = m
         GSGassicherheit()      '   ' SEITE 60
         GSDruckproMeter()
         Dim Zähler As Integer
         For Zähler = 0 To m
             I = Zähler
+            GSWiderstandswert()
             GSZetaLge()
             GSRohrWiderstand()        'SEITE 94
             GSSumGes()

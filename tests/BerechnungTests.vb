@@ -139,6 +139,10 @@ Public Class BerechnungTests
         Dim Zähler = Array.FindIndex(Zeilen, Function(Z) Z.Contains("Gaszähler G 2,5"))
         Dim Letzte = Function(Z As String) CDbl(Z.Split({" "c}, StringSplitOptions.RemoveEmptyEntries).Last())
         Assert.Equal(Letzte(Zeilen(Zähler - 1)) + Letzte(Zeilen(Zähler)) + Letzte(Zeilen(Zähler + 1)), Letzte(Zeilen(Zähler + 3)), 1)
+        ' Die Strömungswächter-Rechnung nimmt dessen Auslegungsstrom und zählt Wächter und Zähler mit.
+        Assert.Equal(SumZetha(0, 0) * 0.397 * (353.67766 * GSS * fGs(0) / Dm(0, 0) ^ 2) ^ 2 / 2, RZetha(0, 0), 3)
+        Assert.True(dpgs1(0, 1) > 0 AndAlso dPgz1(0, 1) > 0)
+        Assert.Equal(Pverbraucht(0, 0) + Pverbraucht(0, 1) + dpgs1(0, 1) + dPgz1(0, 1), GSPGesV, 1)
 
         Strang(Haupt, Haupt.optCuRohr, "2", "30", "12")
         Bei(Sub() Haupt.btnNächsterStrang.PerformClick())
