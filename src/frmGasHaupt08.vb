@@ -708,7 +708,12 @@ Imports System.Windows.Forms
             For Each Leiste In Seitenansicht.Controls.OfType(Of ToolStrip)()
                 Leiste.Items(0).Enabled = mnuDrucken.Enabled
             Next
+            ' Under Mono the preview takes over a status-dialog controller left by Drucken and prints
+            ' through it, so it gets a plain one and Drucken gets its own back afterwards.
+            Dim Druckweg = PrintDocument1.PrintController
+            PrintDocument1.PrintController = New StandardPrintController
             Seitenansicht.ShowDialog()
+            PrintDocument1.PrintController = Druckweg
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try

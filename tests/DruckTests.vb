@@ -22,13 +22,19 @@ Public Class DruckTests
     End Sub
 
     <Fact>
-    Public Sub Seitenansicht_zeigt_PrintDocument1_mit_dem_Bericht()
+    Public Sub Seitenansicht_zeigt_PrintDocument1_mit_dem_Bericht_ohne_zu_drucken()
         Dim Haupt = Formular(Of frmGasHaupt08)()
         Haupt.txtSehen.Text = "Bericht"
-        Bei(Sub() Haupt.SeitenToolStripMenuItem.PerformClick())
+        ' So lässt Drucken unter Mono das Dokument zurück.
+        Dim Drucker As New Drawing.Printing.PreviewPrintController
+        Dim Druckweg As New PrintControllerWithStatusDialog(Drucker)
+        Haupt.PrintDocument1.PrintController = Druckweg
+        Bei(Sub() Haupt.SeitenToolStripMenuItem.PerformClick(), Sub(Fenster) CType(Fenster, PrintPreviewDialog).PrintPreviewControl.Refresh())
         Assert.Equal({"Seitenansicht"}, Meldungen)
         Assert.Same(Haupt.PrintDocument1, Haupt.Seitenansicht.Document)
         Assert.Equal("Bericht", StringToPrint)
+        Assert.Empty(Drucker.GetPreviewPageInfo())
+        Assert.Same(Druckweg, Haupt.PrintDocument1.PrintController)
     End Sub
 
     <Fact>
