@@ -57,8 +57,9 @@ Module mdlGSBerechnung08
         CZ(1) = 0.397
         'Erdgas kinematische Viskosität
         VI(0) = 0.0000149
+        VI(1) = 0.0000149
         'Propan kinematische Viskosität
-        VI(1) = 0.000014
+        VI(2) = 0.000014
         ROL(1) = 1.2931
         ROL(2) = 1.2013
         RechenDruck(0) = 2300
@@ -89,7 +90,7 @@ Module mdlGSBerechnung08
             q = 0.01
             Do
                 ' Roughness is taken by pipe material L.
-                U1(S1, I) = (1 / (-2 * Math.Log10(2.51 / ReZahl / Math.Sqrt(q) + Kr(L) / 1000 / 0.27 / (Dm(S1, I) / 1000)))) ^ 2
+                U1(S1, I) = (1 / (-2 * Math.Log10(2.51 / ReZahl / Math.Sqrt(q) + Kr(L) / 1000 * 0.27 / (Dm(S1, I) / 1000)))) ^ 2
                 r = Math.Abs(q / U1(S1, I) - 1)
                 q = U1(S1, I)
             Loop Until r < 0.00001
@@ -123,7 +124,7 @@ Module mdlGSBerechnung08
 
     Public Sub GSDruckproMeter()
         GSPhöhe = fH * Höhe(S1, I)
-        ' fH comes from DruckproMeter and a from GSBerechnung. The divisor adds the fitting length
+        ' fH comes from DruckproMeter and a from GSGassicherheit. The divisor adds the fitting length
         ' to the pipe length.
         GSproM = ((RechenDruck(a) - GSPhöhe - dPgz1(S1, I) - dpgs1(S1, I)) / ((GSSumLängeTeilstrk) + GSZetlng))
         GSPTeilstrck = GSproM * GSTeilLng(S1, I)
@@ -135,6 +136,7 @@ Module mdlGSBerechnung08
         Else
             c = 0
         End If
+        a = c
         ' Example: GSS 2.5 with fGs(0) = 1.8 gives 4.5.
         GSVolum = GSS * fGs(c)
         ' Example: 50 * 1.8² = 162.
@@ -150,8 +152,8 @@ Module mdlGSBerechnung08
     End Sub
 
     Public Sub GSBerechnung()
-        ' a selects the design pressure for GSDruckproMeter, and the last branch compares against
-        ' RechenDruck(a) left from an earlier call. RM must stay within 0..4 for GSTyp.
+        ' a selects the design pressure. GSGassicherheit sets it from RM, so the last branch
+        ' compares against 1400 for a strand with plastic pipe. RM must stay within 0..4 for GSTyp.
         If GSPGesV < RechenDruck(0) And RM < 1 Then
             GSTyp(RM) = " M"
             a = 0

@@ -147,6 +147,7 @@ Module mdlGasBerechnungen
         'lese Dichtewerte Luft, Erdgas,Propangas
         D(0) = D1
         D(1) = D1
+        D(2) = D2
         ' Standard-state factor. With PB = 1012, PG(1) = 23 and PW = 0 it is 273.15 / 285.14 *
         ' 1035 / 1013.25 = 0.9785, stored as 0.979.
         ZG = (TG / (TG + TE) * (PB + PG(1) - PW)) / 1013.25
@@ -177,7 +178,8 @@ Module mdlGasBerechnungen
         CZ(0) = 0.30652
         CZ(1) = 0.397
         VI(0) = VI2
-        VI(1) = VI1
+        VI(1) = VI2
+        VI(2) = VI1
         ROL(1) = 1.2931
         ROL(2) = 1.2013
         RechenDruck(0) = 2300
@@ -355,6 +357,7 @@ Module mdlGasBerechnungen
         Kr(0) = 0.15    'Stahl
         Kr(1) = 0.0015  ' Kupfer
         Kr(2) = 0.007   'Kunststoffrohr
+        RMat = L
         ' 353.67766 = 4 / (π * 3600) * 10^6, which turns a flow per hour and a diameter in mm into
         ' a velocity. 2.33 through 20 mm gives about 2.06.
         W = 353.67766 * Volum / (Di(E) ^ 2) 'SG: E:=1
@@ -371,7 +374,7 @@ Module mdlGasBerechnungen
             ' change drops below 1e-5.
             z = 0.01
             Do
-                U = (1 / (-2 * Math.Log10(2.51 / Re / Math.Sqrt(z) + Kr(RMat) / 1000 / 0.27 / (Di(E) / 1000)))) ^ 2
+                U = (1 / (-2 * Math.Log10(2.51 / Re / Math.Sqrt(z) + Kr(RMat) / 1000 * 0.27 / (Di(E) / 1000)))) ^ 2
                 q = Math.Abs(z / U - 1)
                 z = U
             Loop Until q < 0.00001
@@ -409,7 +412,7 @@ Module mdlGasBerechnungen
         ' are module-wide.
         Pverbraucht(S1, I) = PVerbrauch
         Prest(S1, I) = PRst
-        PjeMeter(S1, I) = Pj
+        PjeMeter(S1, I) = PVerbrauch / LtgGes
         PproM(S1, I) = Pverbraucht(S1, I) / teilstrläng(S1, I)
         Dm(S1, I) = Di(E)
     End Sub
@@ -452,7 +455,7 @@ Module mdlGasBerechnungen
         End If
     End Sub
     Public Sub Rohrkorrektur()
-        Select Case L
+        Select Case L3
             Case 0
                 L = 0   'rohrmat.vb
                 Call StDnKorrektur()
@@ -460,13 +463,13 @@ Module mdlGasBerechnungen
                 L = 1
                 Call CuDnKorrektur()
             Case 2
-                L = 2
+                L = 1
                 Call EStDnKorrektur()
             Case 3
-                L = 3
+                L = 2
                 Call VPEDnKorrektur()
             Case 4
-                L = 4
+                L = 2
                 Call KSTDnKorrektur()
         End Select
         ' Order matters because each step reads what the previous one set: U first, then Zetalnge.

@@ -87,11 +87,11 @@ Module mdlRohrmat
             Di(7) = 51.5
             DN(S1, I) = 57
             E = 7
-        Case 51.5 To 57.7
+        Case 51.5 To 57.5
             Di(8) = 57.5
             DN(S1, I) = 64
             E = 8
-        Case 57.7 To 64.0#
+        Case 57.5 To 64.0#
             Di(9) = 64.0#
             DN(S1, I) = 70
             E = 9
@@ -208,7 +208,7 @@ Module mdlRohrmat
     ' Above 45.6 no Case matches and nothing is set.
     Select Case D0
         'Tabelle der VPE-Rohr Innen- und Nennweiten für PN2,5
-        Case Is < 14.5
+        Case Is <= 14.4
             Di(0) = 14.4
             E = 0
             DN(S1, I) = 15
@@ -364,7 +364,7 @@ Module mdlRohrmat
             Di(1) = 21.25
             DN(S1, I) = 20
         Case 2
-            Di(2) = 27.0#
+            Di(2) = 27.2
             DN(S1, I) = 25
         Case 3
             Di(3) = 35.75
@@ -374,7 +374,7 @@ Module mdlRohrmat
             DN(S1, I) = 40
         Case 5
             Di(5) = 41.8
-            DN(S1, I) = 46
+            DN(S1, I) = 41
         Case 6
             Di(6) = 45.8
             DN(S1, I) = 50
@@ -420,7 +420,7 @@ Module mdlRohrmat
             Di(0) = 13.0#
             DN(S1, I) = 15
         Case 1
-            Di(1) = 15.0#
+            Di(1) = 16.0#
             DN(S1, I) = 18
         Case 2
             Di(2) = 19.0#
@@ -432,7 +432,7 @@ Module mdlRohrmat
             Di(4) = 32.0#
             DN(S1, I) = 35
         Case 5
-            Di(5) = 38.0#
+            Di(5) = 39.0#
             DN(S1, I) = 42
         Case 6
             Di(6) = 50.0#
@@ -445,7 +445,7 @@ Module mdlRohrmat
             DN(S1, I) = 76
         Case 9
             Di(9) = 76.0#
-            DN(S1, I) = 82
+            DN(S1, I) = 80
         Case 10
             Di(10) = 84.9
             DN(S1, I) = 89
@@ -528,7 +528,7 @@ Module mdlRohrmat
             Di(0) = 16.0#
             DN(S1, I) = 15
         Case 1
-            Di(1) = 22.4
+            Di(1) = 20.4
             DN(S1, I) = 20
         Case 2
             Di(2) = 26.02

@@ -35,6 +35,11 @@ Public Class BerechnungTests
         CType(Haupt.Controls.Find("rbnStrömungswächter", True).Single(), RadioButton).Checked = True
     End Sub
 
+    ''' <summary>λ nach Haaland, das Colebrook auf wenige Prozent trifft.</summary>
+    Private Shared Function Haaland(Reynolds As Double, Rauheit As Double, Weite As Double) As Double
+        Return (-1.8 * Math.Log10(6.9 / Reynolds + (Rauheit / Weite / 3.7) ^ 1.11)) ^ -2
+    End Function
+
     <Fact>
     Public Sub Wobbezahl_für_Erdgas_L_und_Erdgas_H()
         Dim Haupt = Hauptfenster()
@@ -141,6 +146,8 @@ Public Class BerechnungTests
         Assert.Equal(Letzte(Zeilen(Zähler - 1)) + Letzte(Zeilen(Zähler)) + Letzte(Zeilen(Zähler + 1)), Letzte(Zeilen(Zähler + 3)), 1)
         ' Die Strömungswächter-Rechnung nimmt dessen Auslegungsstrom und zählt Wächter und Zähler mit.
         Assert.Equal(SumZetha(0, 0) * 0.397 * (353.67766 * GSS * fGs(0) / Dm(0, 0) ^ 2) ^ 2 / 2, RZetha(0, 0), 3)
+        Dim GSRe = 353.67766 * GSS * fGs(0) / Dm(0, 0) / VI(0) / 1000
+        Assert.InRange(U1(0, 0) / Haaland(GSRe, Kr(0), Dm(0, 0)), 0.97, 1.03)
         Assert.True(dpgs1(0, 1) > 0 AndAlso dPgz1(0, 1) > 0)
         Assert.Equal(Pverbraucht(0, 0) + Pverbraucht(0, 1) + dpgs1(0, 1) + dPgz1(0, 1), GSPGesV, 1)
 
@@ -167,22 +174,45 @@ Public Class BerechnungTests
     End Sub
 
     <Fact>
-    Public Sub KorrekturI_nimmt_grössere_Rohre_bis_der_Druckverlust_passt()
+    Public Sub KorrekturI_nimmt_grössere_Rohre_desselben_Materials_bis_der_Druckverlust_passt()
         Werte()
-        RO(0) = 0.8
         Wicht = 0.8
         Volum = 5
         teilstrläng(0, 0) = 10
         SumZetha(0, 0) = 1
-        Rohrmat(0, 0) = "St"
-        D0 = 15
-        RohrWahl()
-        PTeilstrck = 50
-        Widerstandswert()
-        ZetaLge()
-        RohrWiderstand()
-        Assert.True(DN(0, 0) > 15)
-        Assert.True(Pverbraucht(0, 0) <= 50)
-        Assert.Equal(Di(E), Dm(0, 0))
+        For Each Fall In {Tuple.Create("St", 0), Tuple.Create("VPE", 1)}
+            Rohrmat(0, 0) = Fall.Item1
+            J = Fall.Item2
+            D0 = 15
+            RohrWahl()
+            PTeilstrck = 50
+            Widerstandswert()
+            ZetaLge()
+            RohrWiderstand()
+            Assert.True(DN(0, 0) > 15)
+            Assert.True(Pverbraucht(0, 0) <= 50)
+            Assert.Equal(Di(E), Dm(0, 0))
+            ' Colebrook mit der Rauheit des Materials; Erdgas H hat die Viskosität von Erdgas L.
+            Assert.Equal(Dm(0, 0) * W1 / VI(0) / 1000, Re, 0)
+            Assert.InRange(U / Haaland(Re, Kr(L), Dm(0, 0)), 0.97, 1.03)
+            ' Die Tabelle des Materials gibt knapp unter der gefundenen Weite dieselbe Nennweite.
+            Dim Nennweite = DN(0, 0)
+            D0 = Dm(0, 0) - 0.01
+            RohrWahl()
+            Assert.Equal(Nennweite, DN(0, 0))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Strömungswächter_über_1400_Pa_wird_bei_Kunststoffrohr_abgeglichen_auch_wenn_die_letzte_Teilstrecke_aus_Stahl_ist()
+        Werte()
+        GZTyp = "4"
+        a = 0
+        RM = 1
+        GSGassicherheit()
+        GSPGesV = 1800
+        GSBerechnung()
+        Assert.Equal(" K", GSTyp(1))
+        Assert.Equal(1400, RechenDruck(a))
     End Sub
 End Class
