@@ -180,17 +180,17 @@ Public Class BerechnungTests
         Volum = 5
         teilstrläng(0, 0) = 10
         SumZetha(0, 0) = 1
-        For Each Fall In {Tuple.Create("St", 0), Tuple.Create("VPE", 1)}
+        For Each Fall In {Tuple.Create("St", 0, 50), Tuple.Create("VPE", 1, 50), Tuple.Create("PEv", 0, 200)}
             Rohrmat(0, 0) = Fall.Item1
             J = Fall.Item2
             D0 = 15
             RohrWahl()
-            PTeilstrck = 50
+            PTeilstrck = Fall.Item3
             Widerstandswert()
             ZetaLge()
             RohrWiderstand()
             Assert.True(DN(0, 0) > 15)
-            Assert.True(Pverbraucht(0, 0) <= 50)
+            Assert.True(Pverbraucht(0, 0) <= PTeilstrck)
             Assert.Equal(Di(E), Dm(0, 0))
             ' Colebrook mit der Rauheit des Materials; Erdgas H hat die Viskosität von Erdgas L.
             Assert.Equal(Dm(0, 0) * W1 / VI(0) / 1000, Re, 0)
