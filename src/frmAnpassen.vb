@@ -6,12 +6,17 @@ Public Class frmAnpassen
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFertig.Click
         ' CDbl and CInt throw on empty or non-numeric text, and parse using the current culture's
-        ' decimal separator.
-        HUB(0) = CDbl(Me.txtBetriebsHeizwert.Text)
-        RO(0) = CDbl(Me.txtSpezGewichtGas.Text)
-        HUB(1) = CDbl(Me.txtBetriebsHeizwert2.Text)
-        RO(1) = CDbl(Me.txtSpezGewichtGas2.Text)
-        PB = CInt(Me.txtRegLuftdruck.Text)
+        ' decimal separator. The form then stays open and Anpasswert is not written.
+        Try
+            HUB(0) = CDbl(Me.txtBetriebsHeizwert.Text)
+            RO(0) = CDbl(Me.txtSpezGewichtGas.Text)
+            HUB(1) = CDbl(Me.txtBetriebsHeizwert2.Text)
+            RO(1) = CDbl(Me.txtSpezGewichtGas2.Text)
+            PB = CInt(Me.txtRegLuftdruck.Text)
+        Catch ex As InvalidCastException
+            MsgBox("Nur Zahlen eingeben", MsgBoxStyle.Information, "Eingabeberichtigung")
+            Exit Sub
+        End Try
 
         'auf 2 Dezimalstellen runden
         HUB(0) = Int(HUB(0) * 100 + 0.5) / 100

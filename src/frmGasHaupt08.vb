@@ -180,6 +180,7 @@ Imports System.Windows.Forms
         txtStrangNr.Text = ""                                ' SEITE 57
         txtHöhe.Text = ""
         txtVerbraucher.Text = ""
+        cbVerbraucher.SelectedIndex = -1
         txtTeilstreckeNr.Text = ""
         txtTeilstreckeLänge.Text = ""
         txtBelastungkW.Text = ""
@@ -202,6 +203,7 @@ Imports System.Windows.Forms
         ' Unlike löschen1, this keeps the strand number and height, so the next section of the
         ' same strand needs only its own values.
         txtVerbraucher.Text = ""
+        cbVerbraucher.SelectedIndex = -1
         txtTeilstreckeNr.Text = ""
         txtTeilstreckeLänge.Text = ""
         txtBelastungkW.Text = ""
@@ -223,8 +225,10 @@ Imports System.Windows.Forms
 
         Löschen()
         I += 1
-        ' The material stays checked, so the next section takes it unless another is chosen.
+        ' The material and the line type stay selected, so the next section takes them unless
+        ' others are chosen.
         Rohrmat(S1, I) = Rohrmat(S1, I - 1)
+        BeZ2(S1, I) = BeZ2(S1, I - 1)
         m += 1
         n += 1
         If rbtnGaszähler.Checked Then
@@ -305,9 +309,8 @@ Imports System.Windows.Forms
         'Variablen auf Null setzen
         '----------------------------------------------------------------------
         txtStrangNr.Focus()
-        ' Unchecking fires the CheckedChanged handler of the option that was checked. That handler
-        ' writes Rohrmat for the new S1, and for VPE or KST-Verbundrohr it raises RM again after
-        ' the reset above.
+        ' Unchecking fires the CheckedChanged handler of the option that was checked, which leaves
+        ' at once, so the new strand starts with no material and RM at 0.
         optStahlrohr.Checked = False
         optCuRohr.Checked = False
         optEdelstahlrohr.Checked = False
@@ -378,12 +381,13 @@ Imports System.Windows.Forms
     End Sub
 
     ''' <summary>
-    ''' This handler runs on both check and uncheck, because Checked is not tested. L groups the
+    ''' Only the checked option acts; the one being unchecked leaves at once. L groups the
     ''' materials: 0 is steel, 1 is copper and stainless steel, 2 is VPE and KST-Verbundrohr. Only
     ''' the two plastic pipes raise RM.
     ''' </summary>
     Private Sub optStahlrohr_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optStahlrohr.CheckedChanged
 
+        If Not optStahlrohr.Checked Then Exit Sub
         Rohrmat(S1, I) = "St"
         L = 0
         RM += 0
@@ -395,6 +399,7 @@ Imports System.Windows.Forms
 
     Private Sub optCuRohr_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optCuRohr.CheckedChanged
 
+        If Not optCuRohr.Checked Then Exit Sub
         Rohrmat(S1, I) = "Cu"
         L = 1
         RM += 0
@@ -406,6 +411,7 @@ Imports System.Windows.Forms
 
     Private Sub optKStVerbundrohr_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optKStVerbundrohr.CheckedChanged
 
+        If Not optKStVerbundrohr.Checked Then Exit Sub
         Rohrmat(S1, I) = "PEv"
         L = 2
         RM += 1
@@ -416,6 +422,7 @@ Imports System.Windows.Forms
 
     Private Sub optEdelstahlrohr_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optEdelstahlrohr.CheckedChanged
 
+        If Not optEdelstahlrohr.Checked Then Exit Sub
         Rohrmat(S1, I) = "ESt"
         L = 1
         RM += 0
@@ -427,6 +434,7 @@ Imports System.Windows.Forms
 
     Private Sub optVPErohr_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optVPErohr.CheckedChanged
 
+        If Not optVPErohr.Checked Then Exit Sub
         Rohrmat(S1, I) = "VPE"
         L = 2
         RM += 1
@@ -641,7 +649,7 @@ Imports System.Windows.Forms
 
         rect = New System.Drawing.RectangleF( _
             e.MarginBounds.Left, _
-            e.PageBounds.Top, _
+            e.MarginBounds.Top, _
             e.MarginBounds.Width, _
             e.MarginBounds.Height)
 

@@ -13,9 +13,9 @@ Public Class frmNutzerGas
     Dim EMaile As String
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        ' VB And does not short-circuit, so all three tests always run. Names need at least four
-        ' non-numeric characters: "Anna" passes and "Max" is refused.
-        If Not IsNumeric(txtVorname.Text) And Not txtVorname.Text = "" And Not txtVorname.TextLength <= 3 Then
+        ' VB And does not short-circuit, so all three tests always run. Names need at least three
+        ' non-numeric characters: "Max" passes and "Al" is refused.
+        If Not IsNumeric(txtVorname.Text) And Not txtVorname.Text = "" And Not txtVorname.TextLength <= 2 Then
             Vorname = txtVorname.Text
         Else
             MsgBox("Geben Sie bitte Ihren Vornamen ein!", MsgBoxStyle.Information, "Eingabeberichtigung Vorname")
@@ -23,7 +23,7 @@ Public Class frmNutzerGas
             Exit Sub
         End If
 
-        If Not IsNumeric(txtName.Text) And Not txtName.Text = "" And Not txtName.TextLength <= 3 Then
+        If Not IsNumeric(txtName.Text) And Not txtName.Text = "" And Not txtName.TextLength <= 2 Then
             HName = txtName.Text
         Else
             MsgBox("Geben Sie bitte Ihren Namen ein!", MsgBoxStyle.Information, "Eingabeberichtigung Name")
@@ -31,7 +31,7 @@ Public Class frmNutzerGas
             Exit Sub
         End If
 
-        If Not IsNumeric(txtStrasse.Text) And Not txtStrasse.Text = "" And Not txtStrasse.TextLength <= 3 Then
+        If Not IsNumeric(txtStrasse.Text) And Not txtStrasse.Text = "" And Not txtStrasse.TextLength <= 2 Then
             Strasse = txtStrasse.Text
         Else
             MsgBox("Geben Sie bitte Ihre Strasse ein!", MsgBoxStyle.Information, "Eingabeberichtigung Strasse")
@@ -39,9 +39,9 @@ Public Class frmNutzerGas
             Exit Sub
         End If
 
-        ' Only purely numeric house numbers pass, so "12a" is refused.
-        If IsNumeric(txtHsNr.Text) And Not txtHsNr.Text = "" Then
-            HsNr = CInt(txtHsNr.Text)
+        ' A house number must begin with a number, so "12a" passes.
+        If Val(txtHsNr.Text) > 0 And Not txtHsNr.Text = "" Then
+            HsNr = txtHsNr.Text
         Else
             MsgBox("Geben Sie bitte Ihre Hausnummer ein!", MsgBoxStyle.Information, "Eingabeberichtigung HausNr")
             txtHsNr.Focus()
@@ -49,15 +49,15 @@ Public Class frmNutzerGas
         End If
 
         If IsNumeric(txtPLZ.Text) And Not txtPLZ.Text = "" And Not txtPLZ.TextLength <= 3 Then
-            ' CInt drops leading zeros, so "01067" is stored as "1067".
-            PLZ = CInt(txtPLZ.Text)
+            ' Kept as text, so "01067" keeps its leading zero.
+            PLZ = txtPLZ.Text
         Else
             MsgBox("Geben Sie bitte die Postleitzahl ein!", MsgBoxStyle.Information, "Eingabeberichtigung PLZ")
             txtPLZ.Focus()
             Exit Sub
         End If
 
-        If Not IsNumeric(txtOrt.Text) And Not txtOrt.Text = "" And Not txtOrt.TextLength <= 3 Then
+        If Not IsNumeric(txtOrt.Text) And Not txtOrt.Text = "" And Not txtOrt.TextLength <= 2 Then
             Ort = txtOrt.Text
         Else
             MsgBox("Geben Sie bitte Ihren Ort ein!", MsgBoxStyle.Information, "Eingabeberichtigung Ort")
@@ -65,8 +65,8 @@ Public Class frmNutzerGas
             Exit Sub
         End If
 
-        ' Telephone entries must be non-numeric and at least six characters long.
-        If Not IsNumeric(txtTelefon.Text) And Not txtTelefon.Text = "" And Not txtTelefon.TextLength <= 5 Then
+        ' Telephone entries must be at least six characters long.
+        If Not txtTelefon.Text = "" And Not txtTelefon.TextLength <= 5 Then
             Telefon = txtTelefon.Text
         Else
             MsgBox("Geben Sie bitte Ihre TelefonNr ein!", MsgBoxStyle.Information, "Eingabeberichtigung TelefonNr")

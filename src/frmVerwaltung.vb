@@ -74,9 +74,9 @@ Public Class frmVerwaltung
         With dlgDateiÖffnen
             If .ShowDialog() = Windows.Forms.DialogResult.OK Then
                 frmGasHaupt08.txtSehen.Text = .FileName
-                ' The check is case sensitive, so "PLAN.TXT" is not opened, though its path stays
-                ' in txtSehen.
-                If frmGasHaupt08.txtSehen.Text.EndsWith(".txt") Then
+                ' The check ignores case, so "PLAN.TXT" is opened too. Another extension leaves its
+                ' path in txtSehen.
+                If frmGasHaupt08.txtSehen.Text.EndsWith(".txt", StringComparison.OrdinalIgnoreCase) Then
                     öffnen()
                 End If
             End If

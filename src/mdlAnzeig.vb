@@ -157,12 +157,12 @@ Module mdlAnzeig
         LfNr = LfNr + 1
         ' Every field is right-aligned to a fixed width, so changing one width shifts all later
         ' columns against the Formularkopf head.
-        RErgeb = String.Format("{0,4}", LfNr, "#0") & String.Format("{0,4}", TeilstrNr(S1, I), "#0") _
-               & String.Format("{0,9}", SumWärmelast(S1, I), "##0.00") & String.Format("{0,7}", BeZ1(S1, I)) _
-               & String.Format("{0,6}", Volumen(S1, I), "#0.00") & String.Format("{0,6}", BeZ(L3)) & String.Format("{0,4}", BeZ2(S1, I)) _
-               & String.Format("{0,6}", teilstrläng(S1, I), "#0.00") & String.Format("{0,5}", SumZetha(S1, I), "#0.0") & String.Format("{0,6}", Zetalänge(S1, I), "#0.00") _
-               & String.Format("{0,5}", DN(S1, I), "#00") & String.Format("{0,7}", PjeMeter(S1, I), "##0.0") & String.Format("{0,7}", Pverbraucht(S1, I), "##0.00") _
-               & String.Format("{0,79}", PGes, "##0.0") & NZ
+        RErgeb = String.Format("{0,4:#0}", LfNr) & String.Format("{0,4:#0}", TeilstrNr(S1, I)) _
+               & String.Format("{0,9:##0.00}", SumWärmelast(S1, I)) & String.Format("{0,7}", BeZ1(S1, I)) _
+               & String.Format("{0,6:#0.00}", Volumen(S1, I)) & String.Format("{0,6}", BeZ(L3)) & String.Format("{0,4}", BeZ2(S1, I)) _
+               & String.Format("{0,6:#0.00}", teilstrläng(S1, I)) & String.Format("{0,5:#0.0}", SumZetha(S1, I)) & String.Format("{0,6:#0.00}", Zetalänge(S1, I)) _
+               & String.Format("{0,5:#00}", DN(S1, I)) & String.Format("{0,7:##0.0}", PjeMeter(S1, I)) & String.Format("{0,7:##0.00}", Pverbraucht(S1, I)) _
+               & String.Format("{0,7:##0.0}", PGes) & NZ
         ' Each call appends one row. RErgeb1 collects all rows until it is cleared elsewhere, and
         ' Anzeige prints the whole collection.
         RErgeb1 = RErgeb1 & RErgeb
@@ -174,15 +174,15 @@ Module mdlAnzeig
         ' what is shown.
         PGes = Int(PGes * 100 + 0.5) / 100
         LfNr = LfNr + 1
-        RErgeb2 = String.Format("{0,4}", LfNr, "#0") & String.Format("{0,42}", "          Gaszähler ") _
-                & String.Format("{0,4}", GZ) & String.Format("{0,25}", dPgz(S1), "##0.00") & NZ
+        RErgeb2 = String.Format("{0,4:#0}", LfNr) & String.Format("{0,42}", "          Gaszähler ") _
+                & String.Format("{0,4}", GZ) & String.Format("{0,25:##0.00}", dPgz(S1)) & NZ
 
         LfNr = LfNr + 1
-        RErgeb3 = String.Format("{0,4}", LfNr, "#0") & String.Format("{0,42}", "Gasströmungswächter ") _
-                & String.Format("{0,4}", GS) & String.Format("{0,2}", GSTyp(RM)) & String.Format("{0,22}", dpgs(S1), "#0.00") & NZ
+        RErgeb3 = String.Format("{0,4:#0}", LfNr) & String.Format("{0,42}", "Gasströmungswächter ") _
+                & String.Format("{0,4}", GS) & String.Format("{0,2}", GSTyp(RM)) & String.Format("{0,22:#0.00}", dpgs(S1)) & NZ
 
         ' The width of 77 puts the total at the right edge, under the last column.
-        RErgeb4 = String.Format("{0,77}", PGes, "##0.0") & NZ
+        RErgeb4 = String.Format("{0,77:##0.0}", PGes) & NZ
     End Sub
     Public Sub RErgebnisTab()
 
@@ -203,7 +203,7 @@ Module mdlAnzeig
         ' count, so each Persodat entry must fit its width.
         n3(0) = 9 - Len(Persodat(0))
         n3(1) = 18 - Len(Persodat(1))
-        n3(2) = 30 - Len(Persodat(3))
+        n3(2) = 30 - Len(Persodat(4))
         n3(3) = 38 - (Len(Persodat(5)) + Len(Persodat(6)))
         n3(4) = 36 - (Len(Persodat(10)) + Len(Persodat(11)))
         n3(5) = 31 - Len(Persodat(6))
@@ -300,9 +300,9 @@ Module mdlAnzeig
         ' table separator before building TabKopf, so EiKopf must run first or the title would end
         ' up inside the table head.
         Ueb16 = "Druckverlustberechnung der Gasleitung Strang Nr: " & StrNr.ToString() & NZ
-        Ergeb10 = "Antriebsdruck (300 + Druckgewinn Höhe) :" & String.Format(Antrieb, "000.00") & " Pa" & NZ
-        Ergeb5 = "Gasströmungswächter TYP: " & GS & GSTyp(RM) & " Druckverlust: " & String.Format(GSPGesV, "#00.00") _
-                    & " Pa   Rechendruck:" & String.Format(RechenDruck(a), "#00.00") & " Pa" & NZ
+        Ergeb10 = "Antriebsdruck (300 + Druckgewinn Höhe) :" & Format(Antrieb, "000.00") & " Pa" & NZ
+        Ergeb5 = "Gasströmungswächter TYP: " & GS & GSTyp(RM) & " Druckverlust: " & Format(GSPGesV, "#00.00") _
+                    & " Pa   Rechendruck:" & Format(RechenDruck(a), "#00.00") & " Pa" & NZ
         ' RErgeb5 has slots 0 to 15, one per strand, so S1 must stay in that range. RAn follows
         ' the same rule.
         RErgeb5(S1) = Ueb16 & Ergeb10 & Ergeb5 & Ueb82 & NZ & NZ
@@ -314,16 +314,16 @@ Module mdlAnzeig
         ' Each pad is the column width minus the length of the same formatted text printed in
         ' Ergeb7, so the numbers end at fixed columns. Space rejects a negative pad, so each
         ' formatted value must fit within 8, 9 or 12 characters.
-        N(20) = 8 - String.Format(teillge1, "00.00").Length
-        N(21) = 8 - String.Format(teillge2, "00.00").Length
-        N(22) = 8 - String.Format(teillge3, "00.00").Length
-        N(23) = 9 - String.Format(teilstrläng(S1, 0), "#00.00").Length
-        N(24) = 9 - String.Format(teilstrläng(S1, 1), "#00.00").Length
-        N(25) = 9 - String.Format(teilstrläng(S1, 2), "#00.00").Length
+        N(20) = 8 - Format(teillge1, "00.00").Length
+        N(21) = 8 - Format(teillge2, "00.00").Length
+        N(22) = 8 - Format(teillge3, "00.00").Length
+        N(23) = 9 - Format(teilstrläng(S1, 0), "#00.00").Length
+        N(24) = 9 - Format(teilstrläng(S1, 1), "#00.00").Length
+        N(25) = 9 - Format(teilstrläng(S1, 2), "#00.00").Length
 
-        N(26) = 12 - String.Format(Pgewinn1, "#00.00").Length
-        N(27) = 12 - String.Format(Pgewinn2, "#00.00").Length
-        N(28) = 12 - String.Format(Pgewinn3, "#00.00").Length
+        N(26) = 12 - Format(Pgewinn1, "#00.00").Length
+        N(27) = 12 - Format(Pgewinn2, "#00.00").Length
+        N(28) = 12 - Format(Pgewinn3, "#00.00").Length
 
         ' These values are rounded here because they are printed in the pressure-gain lines below.
         GSPGewinn = Int(GSPGewinn * 100 + 0.5) / 100
@@ -331,14 +331,14 @@ Module mdlAnzeig
         Dim Ueberschrift As String = " Die Länge (L0) der Teilstrecke mit der kleinsten Nennweite wird zu 100% um 1 Nennweite, " & NZ _
                               & "die um 1 Nennweite grössere (L1) zu 40% und die um 2 Nennweiten grössere (L2) um 10%" & NZ _
                               & "angerechnet" & NZ
-        Dim Ergeb9 As String = " Druckgewinn: " & String.Format(GSPGewinn, "#00.00") & " Pa"
-        Dim Ergeb7 As String = "Druckverlust - Druckgewinn = " & String.Format(GSPGesV, "#00.00") & " - " _
-                              & String.Format(GSPGewinn, "#00.00") & NZ & " GS-Druckverlust Rohrleitung: " & String.Format(GSPRohr, "#00.00") _
-                              & " < Rechendruck: " & String.Format(RechenDruck(a), "#00.00") & " Pa" & NZ _
+        Dim Ergeb9 As String = " Druckgewinn: " & Format(GSPGewinn, "#00.00") & " Pa"
+        Dim Ergeb7 As String = "Druckverlust - Druckgewinn = " & Format(GSPGesV, "#00.00") & " - " _
+                              & Format(GSPGewinn, "#00.00") & NZ & " GS-Druckverlust Rohrleitung: " & Format(GSPRohr, "#00.00") _
+                              & " < Rechendruck: " & Format(RechenDruck(a), "#00.00") & " Pa" & NZ _
                               & " %-Länge    von Länge          Druckgewinn " & NZ _
-                              & "  100   " & Space(N(23)) & String.Format(teilstrläng(S1, 0), "#00.00") & Space(N(20)) & String.Format(teillge1, "00.00") & Space(N(26)) & String.Format(Pgewinn1, "#00.00") & NZ _
-                              & "   40   " & Space(N(24)) & String.Format(teilstrläng(S1, 1), "#00.00") & Space(N(21)) & String.Format(teillge2, "00.00") & Space(N(27)) & String.Format(Pgewinn2, "#00.00") & NZ _
-                              & "   10   " & Space(N(25)) & String.Format(teilstrläng(S1, 2), "#00.00") & Space(N(22)) & String.Format(teillge3, "00.00") & Space(N(28)) & String.Format(Pgewinn3, "#00.00") & NZ
+                              & "  100   " & Space(N(23)) & Format(teilstrläng(S1, 0), "#00.00") & Space(N(20)) & Format(teillge1, "00.00") & Space(N(26)) & Format(Pgewinn1, "#00.00") & NZ _
+                              & "   40   " & Space(N(24)) & Format(teilstrläng(S1, 1), "#00.00") & Space(N(21)) & Format(teillge2, "00.00") & Space(N(27)) & Format(Pgewinn2, "#00.00") & NZ _
+                              & "   10   " & Space(N(25)) & Format(teilstrläng(S1, 2), "#00.00") & Space(N(22)) & Format(teillge3, "00.00") & Space(N(28)) & Format(Pgewinn3, "#00.00") & NZ
         RErgeb8 = Ueberschrift & Ergeb9 & Ergeb7 & Ueb21 & NZ
     End Sub
 End Module

@@ -82,20 +82,19 @@ Module mdlDruckGas
 					Speicher = Speicher & Zeile & NZ
 				End While
 				
-                frmVerwaltung.ÖffnenToolStripMenuItem.Enabled = False
-                frmVerwaltung.Close()
-                ' The text must be set before ShowDialog, which blocks until frmGasHaupt08 closes.
-                frmGasHaupt08.txtSehen.Text = Speicher
-                frmGasHaupt08.txtSehen.Enabled = True
-                ' The file stays open until the main form closes, because Finally runs only after
-                ' ShowDialog returns.
-                frmGasHaupt08.ShowDialog()                  'frmGasHaupt08 wird geladen und angezeigt120810: dotnet jetzt ShowDialog (kein Show)
-				
 			Catch ex As Exception
 				MsgBox("Fehler beim öffnen der Datei")
+				Exit Sub
 			Finally
 				FileClose(DateiNr)
 			End Try
+            frmVerwaltung.ÖffnenToolStripMenuItem.Enabled = False
+            frmVerwaltung.Close()
+            ' The text must be set before ShowDialog, which blocks until frmGasHaupt08 closes.
+            ' The file is already closed by then.
+            frmGasHaupt08.txtSehen.Text = Speicher
+            frmGasHaupt08.txtSehen.Enabled = True
+            frmGasHaupt08.ShowDialog()                  'frmGasHaupt08 wird geladen und angezeigt120810: dotnet jetzt ShowDialog (kein Show)
 		End If
 	End Sub
 End Module

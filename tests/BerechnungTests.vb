@@ -142,6 +142,9 @@ Public Class BerechnungTests
         Assert.True(DN(0, 0) > 0 AndAlso DN(0, 1) > 0)
         Dim Zeilen = Erster.Split({vbCrLf}, StringSplitOptions.None)
         Dim Zähler = Array.FindIndex(Zeilen, Function(Z) Z.Contains("Gaszähler G 2,5"))
+        ' Die Zeile zeigt ihre Werte nach den Mustern der Spalten, die laufende Summe gleich dahinter.
+        Assert.Contains((10).ToString(" 0.00 "), Zeilen(Zähler - 2))
+        Assert.Equal(83, Zeilen(Zähler - 2).Length)
         Dim Letzte = Function(Z As String) CDbl(Z.Split({" "c}, StringSplitOptions.RemoveEmptyEntries).Last())
         Assert.Equal(Letzte(Zeilen(Zähler - 1)) + Letzte(Zeilen(Zähler)) + Letzte(Zeilen(Zähler + 1)), Letzte(Zeilen(Zähler + 3)), 1)
         ' Die Strömungswächter-Rechnung nimmt dessen Auslegungsstrom und zählt Wächter und Zähler mit.

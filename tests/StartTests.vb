@@ -21,7 +21,7 @@ Public Class StartTests
         Dim Nutzer = Formular(Of frmNutzerGas)()
         Nutzer.Show()
         Dim Felder = {Nutzer.txtVorname, Nutzer.txtName, Nutzer.txtStrasse, Nutzer.txtHsNr, Nutzer.txtPLZ, Nutzer.txtOrt, Nutzer.txtTelefon, Nutzer.txtEMaile}
-        Dim Eingaben = {"Anna", "Muster", "Hauptstrasse", "12", "10115", "Berlin", "030 1234567", "anna@example.org"}
+        Dim Eingaben = {"Max", "Muster", "Hauptstrasse", "12a", "01067", "Ulm", "0351123456", "max@example.org"}
         For Nr = 0 To 7
             Bei(Sub() Nutzer.btnOK.PerformClick())
             Assert.False(Nutzer.txtCode.Visible)
@@ -33,6 +33,7 @@ Public Class StartTests
 
         Bei(Sub() Nutzer.btnOK.PerformClick())
         Assert.True(Nutzer.txtCode.Visible AndAlso Nutzer.btnCode.Visible)
+        Assert.Equal("01067", GetType(frmNutzerGas).GetField("PLZ", Alle).GetValue(Nutzer))
         Bei(Sub() Nutzer.btnCode.PerformClick())
         Assert.Equal("Geben Sie bitte den Zugangscode ein!", Meldungen.Last())
         Assert.Equal(9, Meldungen.Count)

@@ -40,14 +40,26 @@ Public Class VerwaltungTests
         File.WriteAllLines("bericht.txt", {"Zeile 1", "Zeile 2"})
         File.WriteAllLines("bericht.dat", {"Zeile 1"})
         Dim Gezeigt As String = Nothing
+        Dim Geschlossen = False
         Bei(Sub()
                 Formular(Of frmVerwaltung)().Show()
                 Formular(Of frmVerwaltung)().ÖffnenToolStripMenuItem.PerformClick()
             End Sub,
             Sub(Fenster)
-                If TypeOf Fenster Is frmGasHaupt08 Then Gezeigt = CType(Fenster, frmGasHaupt08).txtSehen.Text Else Bestätigen(Fenster, Path.Combine(Ordner, "bericht.txt"))
+                If TypeOf Fenster Is frmGasHaupt08 Then
+                    Gezeigt = CType(Fenster, frmGasHaupt08).txtSehen.Text
+                    ' Während das Hauptfenster offen ist, ist die Datei schon wieder geschlossen.
+                    Try
+                        File.Open("bericht.txt", FileMode.Open, FileAccess.ReadWrite, FileShare.None).Close()
+                        Geschlossen = True
+                    Catch ex As IOException
+                    End Try
+                Else
+                    Bestätigen(Fenster, Path.Combine(Ordner, "bericht.txt"))
+                End If
             End Sub)
         Assert.Equal("Zeile 1" & vbCrLf & "Zeile 2" & vbCrLf, Gezeigt)
+        Assert.True(Geschlossen)
 
         Meldungen.Clear()
         Bei(Sub()
@@ -62,6 +74,9 @@ Public Class VerwaltungTests
     Public Sub Anpassen_rundet_schreibt_Anpasswert_und_Anpasslesen_liest_es_zurück()
         Dim Anpassen = Formular(Of frmAnpassen)()
         Anpassen.Show()
+        Anpassen.txtRegLuftdruck.Text = ""
+        Bei(Sub() Anpassen.btnFertig.PerformClick())
+        Assert.Equal({"Nur Zahlen eingeben"}, Meldungen)
         Anpassen.txtBetriebsHeizwert.Text = CStr(8.456)
         Anpassen.txtSpezGewichtGas.Text = CStr(0.6436)
         Anpassen.txtBetriebsHeizwert2.Text = CStr(10.004)
