@@ -174,15 +174,15 @@ Module mdlAnzeig
         ' what is shown.
         PGes = Int(PGes * 100 + 0.5) / 100
         LfNr = LfNr + 1
-        RErgeb2 = String.Format("{0,4:#0}", LfNr) & String.Format("{0,42}", "          Gaszähler ") _
-                & String.Format("{0,4}", GZ) & String.Format("{0,25:##0.00}", dPgz(S1)) & NZ
+        RErgeb2 = String.Format("{0,4}", LfNr, "#0") & String.Format("{0,42}", "          Gaszähler ") _
+                & String.Format("{0,4}", GZ) & String.Format("{0,25}", dPgz(S1), "##0.00") & NZ
 
         LfNr = LfNr + 1
-        RErgeb3 = String.Format("{0,4:#0}", LfNr) & String.Format("{0,42}", "Gasströmungswächter ") _
-                & String.Format("{0,4}", GS) & String.Format("{0,2}", GSTyp(RM)) & String.Format("{0,22:#0.00}", dpgs(S1)) & NZ
+        RErgeb3 = String.Format("{0,4}", LfNr, "#0") & String.Format("{0,42}", "Gasströmungswächter ") _
+                & String.Format("{0,4}", GS) & String.Format("{0,2}", GSTyp(RM)) & String.Format("{0,22}", dpgs(S1), "#0.00") & NZ
 
         ' The width of 77 puts the total at the right edge, under the last column.
-        RErgeb4 = String.Format("{0,77:##0.0}", PGes) & NZ
+        RErgeb4 = String.Format("{0,77}", PGes, "##0.0") & NZ
     End Sub
     Public Sub RErgebnisTab()
 
