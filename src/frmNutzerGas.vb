@@ -40,7 +40,7 @@ Public Class frmNutzerGas
         End If
 
         ' A house number must begin with a number, so "12a" passes.
-        If Val(txtHsNr.Text) > 0 And Not txtHsNr.Text = "" Then
+        If Val(txtHsNr.Text) > 0 Then
             HsNr = txtHsNr.Text
         Else
             MsgBox("Geben Sie bitte Ihre Hausnummer ein!", MsgBoxStyle.Information, "Eingabeberichtigung HausNr")
