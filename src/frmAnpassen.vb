@@ -4,7 +4,7 @@ Public Class frmAnpassen
         InitializeComponent()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFertig.Click
+    Private Sub btnFertig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFertig.Click
         ' CDbl and CInt throw on empty or non-numeric text, and parse using the current culture's
         ' decimal separator. The form then stays open and Anpasswert is not written.
         Try

@@ -64,7 +64,7 @@ Module mdlAnzeig
     Public Anz5 As Short
     Public Anz6 As Short
     Public Anz7 As Short
-    Public Ans8 As Short
+    Public Anz8 As Short
     Public Anz9 As Short
 
     Public Anzeigen As String

@@ -13,7 +13,7 @@ Module mdlDruckGas
 	
 	'Benötigt in Fkt. TextPrinter, CharFling
 	Public LineOfText, StringToPrint, Gastext, Gasleitg, Ergeb, GesReihe, Reihe As String
-	Public Anz1, Anz2, Anz3, Anz4, Anz5, Anz6, Anz7, Ans8, Anz9 As Short ' Anzahl Zeichen jedes Ueberschriftfeldes
+	Public Anz1, Anz2, Anz3, Anz4, Anz5, Anz6, Anz7, Anz8, Anz9 As Short ' Anzahl Zeichen jedes Ueberschriftfeldes
 	
 	Public PrintFont As New System.Drawing.Font("Courier New", 10)
 	
