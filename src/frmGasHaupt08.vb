@@ -22,7 +22,7 @@ Imports System.Windows.Forms
             StrNr = txtStrangNr.Text
         Else
             MsgBox("Buchstaben und Zahlen zwischen 1 und 20 eingeben",
-                  +MsgBoxStyle.Information, "Eingabeberichtigung")
+                  MsgBoxStyle.Information, "Eingabeberichtigung")
             txtStrangNr.Focus()
             Exit Sub
         End If
@@ -33,7 +33,7 @@ Imports System.Windows.Forms
         (Val(txtBelastungkW.Text) > 0.2) And (Val(txtBelastungkW.Text) < 1001) Then
             Wärmebelast(S1, I) = txtBelastungkW.Text
         Else
-            MsgBox("Nur Zahlen zwischen 0,2 und 1000 eingeben", +MsgBoxStyle.Information, "Eingabeberichtigung")
+            MsgBox("Nur Zahlen zwischen 0,2 und 1000 eingeben", MsgBoxStyle.Information, "Eingabeberichtigung")
             txtBelastungkW.Focus()
             Exit Sub
         End If
@@ -64,7 +64,7 @@ Imports System.Windows.Forms
 
 
         If optStahlrohr.Checked = False And optCuRohr.Checked = False And optKStVerbundrohr.Checked = False And optEdelstahlrohr.Checked = False And optVPErohr.Checked = False Then
-            MsgBox("Bitte Rohrmaterial eigeben zB Stahlrohr, CuRohr oder VPERohr", +MsgBoxStyle.Information, "Eingabeaufforderung")
+            MsgBox("Bitte Rohrmaterial eigeben zB Stahlrohr, CuRohr oder VPERohr", MsgBoxStyle.Information, "Eingabeaufforderung")
             GroupBox2.Focus()
             Exit Sub
         End If
@@ -73,7 +73,7 @@ Imports System.Windows.Forms
            (Val(txtTeilstreckeNr.Text) > 0) And (Val(txtTeilstreckeNr.Text) < 1001) Then   'SEITE 59
             TeilstrNr(S1, I) = txtTeilstreckeNr.Text
         Else
-            MsgBox("Nur Zahlen zwischen 1 und 1000 eingeben", +MsgBoxStyle.Information, "Eingabeberichtigung")
+            MsgBox("Nur Zahlen zwischen 1 und 1000 eingeben", MsgBoxStyle.Information, "Eingabeberichtigung")
             txtTeilstreckeNr.Focus()
             Exit Sub
         End If
@@ -85,7 +85,7 @@ Imports System.Windows.Forms
             ' The length must lie strictly between 0.1 and 101 m.
             teilstrläng(S1, I) = txtTeilstreckeLänge.Text
         Else
-            MsgBox("Nur Zahlen zwischen 0,2 und 100 eingeben", +MsgBoxStyle.Information, "Eingabeberichtigung")
+            MsgBox("Nur Zahlen zwischen 0,2 und 100 eingeben", MsgBoxStyle.Information, "Eingabeberichtigung")
             txtTeilstreckeLänge.Focus()
             Exit Sub
         End If
@@ -94,7 +94,7 @@ Imports System.Windows.Forms
             ' The height may be negative; the bounds are exclusive, -11 < h < 51.
             Höhe(S1, I) = txtHöhe.Text
         Else
-            MsgBox("Nur Zahlen zwischen -10 und 50 eingeben", +MsgBoxStyle.Information, "Eingabeberichtigung")
+            MsgBox("Nur Zahlen zwischen -10 und 50 eingeben", MsgBoxStyle.Information, "Eingabeberichtigung")
             txtHöhe.Focus()
             Exit Sub
         End If
@@ -104,7 +104,7 @@ Imports System.Windows.Forms
            (Val(txtAbsperrh.Text) > -0.9) And (Val(txtAbsperrh.Text) < 10) Then   'SEITE 58
             Absperrh = txtAbsperrh.Text
         Else
-            MsgBox("Nur Zahlen zwischen 1 und 9 eingeben", +MsgBoxStyle.Information, "Eingabeberichtigung")
+            MsgBox("Nur Zahlen zwischen 1 und 9 eingeben", MsgBoxStyle.Information, "Eingabeberichtigung")
             txtAbsperrh.Focus()
             Exit Sub
         End If
@@ -112,7 +112,7 @@ Imports System.Windows.Forms
            (Val(txtEckv.Text) > -0.9) And (Val(txtEckv.Text) < 10) Then   'SEITE 58
             Eckv = txtEckv.Text
         Else
-            MsgBox("Nur Zahlen zwischen 1 und 9 eingeben", +MsgBoxStyle.Information, "Eingabeberichtigung")
+            MsgBox("Nur Zahlen zwischen 1 und 9 eingeben", MsgBoxStyle.Information, "Eingabeberichtigung")
             txtEckv.Focus()
             Exit Sub
         End If
@@ -121,7 +121,7 @@ Imports System.Windows.Forms
            (Val(txtBog.Text) > -0.9) And (Val(txtBog.Text) < 51) Then   'SEITE 58
             Bog = txtBog.Text
         Else
-            MsgBox("Nur Zahlen zwischen 1 und 50 eingeben", +MsgBoxStyle.Information, "Eingabeberichtigung")
+            MsgBox("Nur Zahlen zwischen 1 und 50 eingeben", MsgBoxStyle.Information, "Eingabeberichtigung")
             txtBog.Focus()
             Exit Sub
         End If
@@ -130,7 +130,7 @@ Imports System.Windows.Forms
            (Val(txtTStck.Text) > -0.9) And (Val(txtTStck.Text) < 21) Then   'SEITE 58
             TStck = txtTStck.Text
         Else
-            MsgBox("Nur Zahlen zwischen 1 und 20 eingeben", +MsgBoxStyle.Information, "Eingabeberichtigung")
+            MsgBox("Nur Zahlen zwischen 1 und 20 eingeben", MsgBoxStyle.Information, "Eingabeberichtigung")
             txtTStck.Focus()
             Exit Sub
         End If
@@ -138,7 +138,7 @@ Imports System.Windows.Forms
            (Val(txtWinkel.Text) > -0.9) And (Val(txtWinkel.Text) < 21) Then   'SEITE 58
             Winkel = txtWinkel.Text
         Else
-            MsgBox("Nur Zahlen zwischen 1und 20 eingeben", +MsgBoxStyle.Information, "Eingabeberichtigung")
+            MsgBox("Nur Zahlen zwischen 1und 20 eingeben", MsgBoxStyle.Information, "Eingabeberichtigung")
             txtWinkel.Focus()
             Exit Sub
         End If
@@ -147,7 +147,7 @@ Imports System.Windows.Forms
            (Val(txtRedu.Text) > -0.9) And (Val(txtRedu.Text) < 21) Then   'SEITE 58
             Redu = txtRedu.Text
         Else
-            MsgBox("Nur Zahlen zwischen 1 und 20 eingeben", +MsgBoxStyle.Information, "Eingabeberichtigung")
+            MsgBox("Nur Zahlen zwischen 1 und 20 eingeben", MsgBoxStyle.Information, "Eingabeberichtigung")
             txtRedu.Focus()
             Exit Sub
         End If
