@@ -474,9 +474,6 @@ Imports System.Windows.Forms
             GS1 = 1
             x1 = 0
             z1 = 1               'SEITE 97
-            If GS1 = 1 Then
-                b = b
-            End If
             Strömungssicherung(Volum)
             GasStrömungswächter(Volum)
             txtVerbraucher.Focus()    '------------------------------------

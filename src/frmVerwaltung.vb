@@ -19,7 +19,6 @@ Public Class frmVerwaltung
             txtBearbeiter.Focus()
             Exit Sub
         End If
-        Dim Jetzt As Date = Now()
         If IsDate(txtDatum.Text) And Not txtDatum.Text = "" Then
             Persodat(2) = txtDatum.Text
         ElseIf txtDatum.Text = "" Then

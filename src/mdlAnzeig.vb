@@ -98,7 +98,6 @@ Module mdlAnzeig
     '----------------  VerwaltungKopf ----------------------------------------------------------------------
     '------------------------------------------------------------------------------------------------------
     Public Sub VerwaltungKopf()
-        Dim Breite As Short = 18
         NZ = vbCrLf
         CR = Chr(13)
         DateiNr = FreeFile()
@@ -192,7 +191,6 @@ Module mdlAnzeig
     '-------------------------------------------------------------------------------------------------------------
     Public Sub KopfZeile()
         NZ = vbCrLf
-        Dim ab As String = Chr(13)
         FUe1 = "zenmerix-p die kleinen Hilfen"
         FUe2 = "            Gasleitungen "
         Ueb8 = "--------------------------------------------------------------------------"

@@ -68,10 +68,8 @@ Module mdlGSBerechnung08
         fGs(1) = 1.45
     End Sub
     Public Sub GSWiderstandswert()
-        Dim V As Double 'kinemetische Viskosität
         Dim q As Double
         Dim r As Double
-        V = 0.001
         Kr(0) = 0.15    'Stahl
         Kr(1) = 0.0015  ' Kupfer
         Kr(2) = 0.007   'Kunststoffrohr

@@ -196,8 +196,6 @@ Module mdlGasBerechnungen
         ' The 1.1 reserves 10 % of the length for fittings, so 20 mbar over 50 m gives 20 / 55 =
         ' 0.364 per metre. SumLängeTeilstrk must be above zero.
         PjMeter = PAntrieb / ((SumLängeTeilstrk) * 1.1) 'Druck pro Meter berechnen
-        Dim Ptest As Single
-        Ptest = PAntrieb * 0.2
         ' PTeilstrck is set by RohrDn. Called before RohrDn, this records the previous section's
         ' budget.
         PTeilstrcke(S1, I) = PTeilstrck
@@ -232,10 +230,6 @@ Module mdlGasBerechnungen
         ' Wicht 0.8 and PjMeter 1 give about 27.4.
         D0 = (625 * Volum * Volum * Wicht * 4 * 1000 / (PjMeter * 0.7)) ^ 0.2  'Rohrnenndurchmesser
         D0 = Int(D0 * 100 + 0.5) / 100
-        Dim PBerechnet As Single
-        Dim PMBerechnet As Single
-        PBerechnet = (353.67766 * Volum * Wicht / (D0 ^ 2))
-        PMBerechnet = (353.67766 * Volum / (D0 ^ 2))
     End Sub
 
     Public Sub Gaszählergrösse()
@@ -348,12 +342,10 @@ Module mdlGasBerechnungen
     End Sub
 
     Public Sub Widerstandswert()
-        Dim V As Double     'kinemetische Viskosität
         Dim q As Double
         Dim z As Double
         Dim RMat As Integer
         RZeta = RZetha(S1, I)
-        V = 0.001
         Kr(0) = 0.15    'Stahl
         Kr(1) = 0.0015  ' Kupfer
         Kr(2) = 0.007   'Kunststoffrohr
@@ -395,9 +387,7 @@ Module mdlGasBerechnungen
     End Sub
 
     Public Sub RohrWiderstand()
-        Dim R1 As Single
         Dim Pj As Single
-        R1 = 625 * U * Volum * Volum * Wicht / ((100 * Di(E) / 1000) ^ 5)
         ' Darcy-Weisbach loss per metre, λ · ρ · w² / (2 d), with d converted to m.
         Pj = U * Wicht * (W ^ 2) / ((Di(E) / 1000) * 2)
         LtgGes = teilstrläng(S1, I) + Zetalnge
