@@ -54,7 +54,7 @@ Module mdlDruckGas
 		Dim Datei As Integer
 		Datei = FreeFile
 		' NZ holds CR LF, the Windows line ending.
-		NZ = Chr(13) & Chr(10)
+		NZ = vbCrLf
 		frmGasHaupt08.dlgDateiSpeichern.Filter = "Textdateien(*.txt)|*.txt"
 		frmGasHaupt08.dlgDateiSpeichern.ShowDialog()
 		Dateiname = frmGasHaupt08.dlgDateiSpeichern.FileName
@@ -69,7 +69,7 @@ Module mdlDruckGas
 	Public Sub öffnen()
 		Dim Speicher As String = ""
 		Dim Zeile As String = ""
-		NZ = Chr(13) & Chr(10)
+		NZ = vbCrLf
 		DateiNr = FreeFile() 'Datei Nummer
         If frmVerwaltung.dlgDateiÖffnen.FileName <> "" Then	'Es muss ein Filename vorhanden sein!!!
 			Try

@@ -150,7 +150,7 @@ Module mdlGasBerechnungen
         D(2) = D2
         ' Standard-state factor. With PB = 1012, PG(1) = 23 and PW = 0 it is 273.15 / 285.14 *
         ' 1035 / 1013.25 = 0.9785, stored as 0.979.
-        ZG = (TG / (TG + TE) * (PB + PG(1) - PW)) / 1013.25
+        ZG = (TG / (TG + TE) * (PB + PG(1) - PW)) / PLN
         ' Rounds half up to three decimals.
         ZG = Int(ZG * 1000 + 0.5) / 1000
         'Obere Heizwert für Propan.Gas:09,30KW/M³,Chun 681,09MJ/m³,Chon 753,25MJ/m³
