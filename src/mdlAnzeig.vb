@@ -48,7 +48,6 @@ Module mdlAnzeig
     Dim RAnz As String
     Dim RAnz1 As String
     ' Tabellenkopf      ..........................................................
-    ' Tabellenkopf      ..........................................................
     Public TStNr As Integer
     Public GruppeBez As String
     Public Rart As String
@@ -99,7 +98,7 @@ Module mdlAnzeig
     '------------------------------------------------------------------------------------------------------
     Public Sub VerwaltungKopf()
         NZ = vbCrLf
-        CR = Chr(13)
+        CR = vbCr
         DateiNr = FreeFile()
         FUe1 = "zenmerix-p die kleinen Hilfen"
         Anz1 = Len(Persodat(3))
@@ -134,7 +133,6 @@ Module mdlAnzeig
     Public Sub RohrTabTabelle()
         NZ = vbCrLf
         ' Abrundung der Wärmelast auf 2 Stellen ..................................
-        ' Abrundung der Wärmelast auf 2 Stellen ..................................
         SumWBelast = Int(SumWBelast * 100 + 0.5) / 100
         Volumen(S1, I) = Int(Volumen(S1, I) * 100 + 0.5) / 100
         SumTeilstrckläng(S1, I) = Int(SumTeilstrckläng(S1, I) * 100 + 0.5) / 100
@@ -142,7 +140,6 @@ Module mdlAnzeig
         Zetalänge(S1, I) = Int(Zetalänge(S1, I) * 100 + 0.5) / 100
         PjeMeter(S1, I) = Int(PjeMeter(S1, I) * 100 + 0.5) / 100
         Pverbraucht(S1, I) = Int(Pverbraucht(S1, I) * 100 + 0.5) / 100
-        PjeMeter(S1, I) = Int(PjeMeter(S1, I) * 100 + 0.5) / 100
         dPgz(S1) = Int(dPgz(S1) * 100 + 0.5) / 100
         dpgs(S1) = Int(dpgs(S1) * 100 + 0.5) / 100
     End Sub
