@@ -9,7 +9,6 @@ Imports System.Windows.Forms
 
     Private PrintPageSettings As New PageSettings
     Dim Zeile, GasText As String
-    Dim Font = "Courier New 10"
     Public FileName As String
     '----------------------------------------------------------------------
     'Addieren der Belastungswerte
